@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("server=localhost;User Id=root;password=<password>;database=northwind")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("datasource=localhost;username=root;password=;database=northwind")>  _
         Public ReadOnly Property northwindConnectionString() As String
             Get
                 Return CType(Me("northwindConnectionString"),String)
@@ -61,6 +61,16 @@ Namespace My
         Public ReadOnly Property cadastroConnectionString() As String
             Get
                 Return CType(Me("cadastroConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("datasource=localhost;username=root;password=;database=northwind")>  _
+        Public ReadOnly Property northwindConnectionString1() As String
+            Get
+                Return CType(Me("northwindConnectionString1"),String)
             End Get
         End Property
     End Class
@@ -77,6 +87,13 @@ Namespace My
         Friend ReadOnly Property Settings() As Global.MySQL_RAD.northwindDataSetTableAdapters.My.MySettings
             Get
                 Return Global.MySQL_RAD.northwindDataSetTableAdapters.My.MySettings.Default
+            End Get
+        End Property
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property MySettings() As My.MySettings
+            Get
+                Return My.MySettings.Default
             End Get
         End Property
     End Module
