@@ -428,4 +428,14 @@ Public Class categoriesTableAdapter
             End If
         End Try
     End Function
+
+    '''<summary>
+    '''Gives a row that was inserted the CategoryID that the database generated for it.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.MySql.Data.MySqlClient.MySqlRowUpdatedEventArgs) Handles _adapter.RowUpdated
+        If ((e.StatementType = Global.System.Data.StatementType.Insert) AndAlso (e.RecordsAffected = 1)) Then
+            e.Row("CategoryID") = e.Command.LastInsertedId
+        End If
+    End Sub
 End Class

@@ -71,7 +71,9 @@ Public Class CategoriesTests
         Dim saved As DataTable = adapter.GetData()
         Assert.Equal("edited", Find(saved, changed)("Description"))
         Assert.Null(Find(saved, deleted))
-        Assert.NotNull(Find(saved, added))
+        Assert.Equal(Find(saved, added)("CategoryID"), row("CategoryID"))
+        row("Description") = "added, then edited"
+        Assert.Equal(1, adapter.Update(table))
     End Sub
 
     <Fact>

@@ -43,13 +43,17 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
-    Public Sub UpdateDataSetSavesAChangedRow()
+    Public Sub UpdateDataSetSavesAChangedAndAnAddedRow()
         Dim name As String = CStr(AddProduct()("ProductName"))
         Dim dataSet As New northwindDataSet()
         Dim table As northwindDataSet.productsDataTable = CType(dataSet.Tables("products"), northwindDataSet.productsDataTable)
         adapter.Fill(table)
         Find(table, name)("UnitsInStock") = 5
-        Assert.Equal(1, adapter.Update(dataSet))
+        Dim row As DataRow = table.NewRow()
+        row("ProductName") = name & "b"
+        table.Rows.Add(row)
+        Assert.Equal(2, adapter.Update(dataSet))
         Assert.Equal(5, Find(adapter.GetData(), name)("UnitsInStock"))
+        Assert.Equal(Find(adapter.GetData(), name & "b")("ProductID"), row("ProductID"))
     End Sub
 End Class
