@@ -53,7 +53,8 @@ Public Class ProductsTests
         row("ProductName") = name & "b"
         table.Rows.Add(row)
         Assert.Equal(2, adapter.Update(dataSet))
-        Assert.Equal(5, Find(adapter.GetData(), name)("UnitsInStock"))
-        Assert.Equal(Find(adapter.GetData(), name & "b")("ProductID"), row("ProductID"))
+        Dim saved As DataTable = adapter.GetData()
+        Assert.Equal(5, Find(saved, name)("UnitsInStock"))
+        Assert.Equal(Find(saved, name & "b")("ProductID"), row("ProductID"))
     End Sub
 End Class
