@@ -89,12 +89,5 @@ Namespace My
                 Return Global.MySQL_RAD.northwindDataSetTableAdapters.My.MySettings.Default
             End Get
         End Property
-        
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property MySettings() As My.MySettings
-            Get
-                Return My.MySettings.Default
-            End Get
-        End Property
     End Module
 End Namespace
